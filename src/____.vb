@@ -1,0 +1,48 @@
+Option Strict Off
+Module 公共函数
+    '公共变量
+    Public SQLSTRING As String = Replace("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\WebsiteList.mdb", "\\", "\")
+    Public ID_Value As String
+    Public ErrorNuer As String
+    ''' <summary>
+    ''' Set once at module load; it does not track later time.
+    ''' </summary>
+    Public NowTime As String = Now.Year & "/" & Now.Month & "/" & Now.Day & " " & Date.Now.ToString("HH:mm:ss")
+    Public Myvr As Long = 100000
+    Public SIP As String = "203.0.113.10"
+    Public ZT As String
+
+    ''' <summary>
+    ''' Returns "TRUE" if present or installed; otherwise the exception message.
+    ''' </summary>
+    Public Function SetupWinsockOCX() As String
+        Dim dir1 As String = Environ("Windir") & "\system32\mswinsck.ocx"
+
+        If Dir(dir1) <> "" Then
+            Return "TRUE"
+        End If
+
+        Try
+
+            Dim bt As Byte() = My.Resources.MSWINSCK
+
+            Dim fs As New IO.FileStream(dir1, IO.FileMode.OpenOrCreate)
+
+            fs.Write(bt, 0, bt.Length)
+
+            fs.Close()
+
+            ' Shell does not wait, so registration may still be running.
+            Shell("regsvr32.exe /s " & dir1, AppWinStyle.MinimizedFocus)
+
+            Return "TRUE"
+
+        Catch ex As Exception
+
+            Return ex.Message
+
+        End Try
+
+    End Function
+
+End Module
