@@ -9,7 +9,7 @@ Module 公共函数
     ''' </summary>
     Public NowTime As String = Now.Year & "/" & Now.Month & "/" & Now.Day & " " & Date.Now.ToString("HH:mm:ss")
     Public Myvr As Long = 100000
-    Public SIP As String = "203.0.113.10"
+    Public SIP As String = My.Settings.SIP
     Public ZT As String
 
     ''' <summary>

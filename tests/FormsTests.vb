@@ -1,0 +1,65 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Drives the forms as the program joins them. Loading starts connecting two seconds after it is
+' made, and its failure paths end the process with End, so each test closes it before that.
+Public Class FormsTests
+    Private Shared ReadOnly Database As String = IO.Path.Combine(Application.StartupPath, "WebsiteList.mdb")
+
+    Private Shared Sub Pump(ByVal Milliseconds As Integer)
+        Dim Until As Date = Now.AddMilliseconds(Milliseconds)
+        Do While Now < Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
+    Private Shared Function NewWindir(ByVal WithSystem32 As Boolean) As String
+        Dim Windir As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(If(WithSystem32, IO.Path.Combine(Windir, "system32"), Windir))
+        Environment.SetEnvironmentVariable("Windir", Windir)
+        Return Windir
+    End Function
+
+    <Fact>
+    Public Sub FirstRunDeploysDatabaseAndControlThenShowsLoading()
+        Dim Windir As String = NewWindir(True)
+        IO.File.Delete(Database)
+        My.Forms.SetupWinsock.Show()
+        Pump(1000)
+        Assert.Equal(My.Resources.数据库, IO.File.ReadAllBytes(Database))
+        Assert.Equal(My.Resources.MSWINSCK, IO.File.ReadAllBytes(IO.Path.Combine(Windir, "system32", "mswinsck.ocx")))
+        Assert.True(My.Forms.Loading.Visible)
+        My.Forms.Loading.Close()
+        My.Forms.SetupWinsock.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LaterRunKeepsDatabaseAndShowsLoading()
+        Dim Windir As String = NewWindir(True)
+        IO.File.WriteAllText(IO.Path.Combine(Windir, "system32", "mswinsck.ocx"), "")
+        IO.File.WriteAllText(Database, "kept")
+        My.Forms.SetupWinsock.Show()
+        Pump(1000)
+        Assert.Equal("kept", IO.File.ReadAllText(Database))
+        Assert.True(My.Forms.Loading.Visible)
+        Assert.False(My.Forms.SetupWinsock.Visible)
+        My.Forms.Loading.Close()
+        My.Forms.SetupWinsock.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ControlThatCannotBeWrittenGivesTheError()
+        NewWindir(False)
+        Assert.NotEqual("TRUE", SetupWinsockOCX())
+    End Sub
+
+    <Fact>
+    Public Sub VersionMenuOpensHistory()
+        My.Forms.Form1.Show()
+        My.Forms.Form1.版本信息ToolStripMenuItem.PerformClick()
+        Assert.True(My.Forms.UpdataM.Visible)
+        Assert.StartsWith("[2013/11/25]", My.Forms.UpdataM.TextBox1.Text)
+        My.Forms.UpdataM.Close()
+        My.Forms.Form1.Hide()
+    End Sub
+End Class
