@@ -1,7 +1,8 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' Drives the forms as the program joins them. Loading starts connecting two seconds after it is
-' made, and its failure paths end the process with End, so each test closes it before that.
+' made, and its failure paths end the process with End, so each test closes it before that or has
+' the update server stand-in listening.
 Public Class FormsTests
     Private Shared ReadOnly Database As String = IO.Path.Combine(Application.StartupPath, "WebsiteList.mdb")
 
@@ -18,6 +19,17 @@ Public Class FormsTests
         IO.Directory.CreateDirectory(If(WithSystem32, IO.Path.Combine(Windir, "system32"), Windir))
         Environment.SetEnvironmentVariable("Windir", Windir)
         Return Windir
+    End Function
+
+    Private Shared Function StartServer(ByVal Version As String) As Process
+        Dim Server As New Process
+        Server.StartInfo = New ProcessStartInfo("mono", IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "UpdateServer.exe") & " " & Version)
+        Server.StartInfo.UseShellExecute = False
+        Server.StartInfo.RedirectStandardOutput = True
+        Server.Start()
+        Server.StandardOutput.ReadLine()
+        公共函数.SIP = "127.0.0.1"
+        Return Server
     End Function
 
     <Fact>
@@ -61,5 +73,34 @@ Public Class FormsTests
         Assert.StartsWith("[2013/11/25]", My.Forms.UpdataM.TextBox1.Text)
         My.Forms.UpdataM.Close()
         My.Forms.Form1.Hide()
+    End Sub
+
+    <Fact>
+    Public Sub CurrentVersionShowsMainWindow()
+        Dim Server As Process = StartServer("100000")
+        Try
+            My.Forms.Loading.Show()
+            Pump(5000)
+            Assert.False(My.Forms.Loading.Visible)
+            Assert.True(My.Forms.Form1.Visible)
+            My.Forms.Form1.Hide()
+            My.Forms.Loading.Close()
+        Finally
+            Server.Kill()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ErrorReplyKeepsWaiting()
+        Dim Server As Process = StartServer("")
+        Try
+            My.Forms.Loading.Show()
+            Pump(5000)
+            Assert.True(My.Forms.Loading.Visible)
+            Assert.False(My.Forms.Form1.Visible)
+            My.Forms.Loading.Close()
+        Finally
+            Server.Kill()
+        End Try
     End Sub
 End Class
