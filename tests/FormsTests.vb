@@ -1,10 +1,24 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' Drives the forms as the program joins them. Loading starts connecting two seconds after it is
-' made, and its failure paths end the process with End, so each test closes it before that or has
-' the update server stand-in listening.
+' made, and its failure paths end the process with End, so each test disposes of it before that or
+' has the update server stand-in listening.
 Public Class FormsTests
+    Implements IDisposable
     Private Shared ReadOnly Database As String = IO.Path.Combine(Application.StartupPath, "WebsiteList.mdb")
+    Private Server As Process
+
+    Public Sub New()
+        公共函数.SIP = "127.0.0.1"
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        My.Forms.Loading = Nothing
+        My.Forms.SetupWinsock = Nothing
+        My.Forms.UpdataM = Nothing
+        My.Forms.Form1 = Nothing
+        If Server IsNot Nothing Then Server.Kill()
+    End Sub
 
     Private Shared Sub Pump(ByVal Milliseconds As Integer)
         Dim Until As Date = Now.AddMilliseconds(Milliseconds)
@@ -21,16 +35,14 @@ Public Class FormsTests
         Return Windir
     End Function
 
-    Private Shared Function StartServer(ByVal Version As String) As Process
-        Dim Server As New Process
+    Private Sub StartServer(ByVal Version As String)
+        Server = New Process
         Server.StartInfo = New ProcessStartInfo("mono", IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "UpdateServer.exe") & " " & Version)
         Server.StartInfo.UseShellExecute = False
         Server.StartInfo.RedirectStandardOutput = True
         Server.Start()
         Server.StandardOutput.ReadLine()
-        公共函数.SIP = "127.0.0.1"
-        Return Server
-    End Function
+    End Sub
 
     <Fact>
     Public Sub FirstRunDeploysDatabaseAndControlThenShowsLoading()
@@ -41,8 +53,6 @@ Public Class FormsTests
         Assert.Equal(My.Resources.数据库, IO.File.ReadAllBytes(Database))
         Assert.Equal(My.Resources.MSWINSCK, IO.File.ReadAllBytes(IO.Path.Combine(Windir, "system32", "mswinsck.ocx")))
         Assert.True(My.Forms.Loading.Visible)
-        My.Forms.Loading.Close()
-        My.Forms.SetupWinsock.Close()
     End Sub
 
     <Fact>
@@ -55,8 +65,6 @@ Public Class FormsTests
         Assert.Equal("kept", IO.File.ReadAllText(Database))
         Assert.True(My.Forms.Loading.Visible)
         Assert.False(My.Forms.SetupWinsock.Visible)
-        My.Forms.Loading.Close()
-        My.Forms.SetupWinsock.Close()
     End Sub
 
     <Fact>
@@ -71,36 +79,23 @@ Public Class FormsTests
         My.Forms.Form1.版本信息ToolStripMenuItem.PerformClick()
         Assert.True(My.Forms.UpdataM.Visible)
         Assert.StartsWith("[2013/11/25]", My.Forms.UpdataM.TextBox1.Text)
-        My.Forms.UpdataM.Close()
-        My.Forms.Form1.Hide()
     End Sub
 
     <Fact>
     Public Sub CurrentVersionShowsMainWindow()
-        Dim Server As Process = StartServer("100000")
-        Try
-            My.Forms.Loading.Show()
-            Pump(5000)
-            Assert.False(My.Forms.Loading.Visible)
-            Assert.True(My.Forms.Form1.Visible)
-            My.Forms.Form1.Hide()
-            My.Forms.Loading.Close()
-        Finally
-            Server.Kill()
-        End Try
+        StartServer("100000")
+        My.Forms.Loading.Show()
+        Pump(5000)
+        Assert.False(My.Forms.Loading.Visible)
+        Assert.True(My.Forms.Form1.Visible)
     End Sub
 
     <Fact>
     Public Sub ErrorReplyKeepsWaiting()
-        Dim Server As Process = StartServer("")
-        Try
-            My.Forms.Loading.Show()
-            Pump(5000)
-            Assert.True(My.Forms.Loading.Visible)
-            Assert.False(My.Forms.Form1.Visible)
-            My.Forms.Loading.Close()
-        Finally
-            Server.Kill()
-        End Try
+        StartServer("")
+        My.Forms.Loading.Show()
+        Pump(5000)
+        Assert.True(My.Forms.Loading.Visible)
+        Assert.False(My.Forms.Form1.Visible)
     End Sub
 End Class
