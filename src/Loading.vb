@@ -46,14 +46,14 @@ Public Class Loading
             Application.DoEvents()
             If Winsock.Getzt = 8 Or Winsock.Getzt = 9 Then
                 MsgBox("服务器连接失败,请重试或者重新下载客户端安装！" & Winsock.Getzt.ToString, MsgBoxStyle.Critical, "连接失败")
-                Shell("rundll32.exe url.dll,FileProtocolHandler http://web.ixvenor.com", AppWinStyle.NormalFocus)
+                Shell("rundll32.exe url.dll,FileProtocolHandler https://web.ixvenor.com", AppWinStyle.NormalFocus)
                 End
             End If
         Loop Until Winsock.Getzt() = 7
 
         If Winsock.Sends("GetNewVer") = False Then
             MsgBox("检查更新失败,请重试或者重新下载客户端安装！", MsgBoxStyle.Critical, "连接超时")
-            Shell("rundll32.exe url.dll,FileProtocolHandler http://web.ixvenor.com", AppWinStyle.NormalFocus)
+            Shell("rundll32.exe url.dll,FileProtocolHandler https://web.ixvenor.com", AppWinStyle.NormalFocus)
             Winsock.CloseA()
             End
         Else
@@ -62,8 +62,8 @@ Public Class Loading
     End Sub
 
     ''' <summary>
-    ''' Runs every second. An "ERROR", empty or non-"V" reply leaves the timer running for the next
-    ''' tick.
+    ''' Runs every second. An "ERROR", empty or non-"V" reply, or one whose last six characters are
+    ''' not all digits, leaves the timer running for the next tick.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer2.Tick
         PictureBox5.Image = My.Resources.检查更新
@@ -74,14 +74,15 @@ Public Class Loading
         ElseIf strDatas = "" Then
             Exit Sub
         Else
-            If Strings.Left(strDatas, 1) = "V" Then
+            If Strings.Left(strDatas, 1) = "V" And Strings.Right(strDatas, 6) Like "######" Then
                 ' The last six characters are read as the server version and compared against
                 ' Myvr, e.g. "V100205" gives 100205.
                 If CLng(Strings.Right(strDatas, 6)) > Myvr Then
                     MsgBox("发现新版本，请更新！", MsgBoxStyle.Information, "检查更新")
-                    Shell("rundll32.exe url.dll,FileProtocolHandler http://web.ixvenor.com/setup.exe", AppWinStyle.NormalFocus)
+                    Shell("rundll32.exe url.dll,FileProtocolHandler https://web.ixvenor.com/setup.exe", AppWinStyle.NormalFocus)
                     End
                 Else
+                    Timer2.Enabled = False
                     Me.Hide()
                     Form1.Show()
                 End If

@@ -32,8 +32,10 @@ Module 公共函数
 
             fs.Close()
 
-            ' Shell does not wait, so registration may still be running.
-            Shell("regsvr32.exe /s " & dir1, AppWinStyle.MinimizedFocus)
+            ' Waits for registration, so a failed one is returned as the error.
+            Dim regsvr32 As Process = Process.Start("regsvr32.exe", "/s """ & dir1 & """")
+            regsvr32.WaitForExit()
+            If regsvr32.ExitCode <> 0 Then Return "regsvr32.exe 注册失败，返回值 " & regsvr32.ExitCode
 
             Return "TRUE"
 

@@ -74,6 +74,20 @@ Public Class FormsTests
     End Sub
 
     <Fact>
+    Public Sub ControlThatCannotBeRegisteredGivesTheError()
+        Dim Windir As String = NewWindir(True)
+        IO.File.WriteAllText(IO.Path.Combine(Windir, "regsvr32.exe"), "#!/bin/sh" & vbLf & "exit 3" & vbLf)
+        Process.Start("chmod", "+x " & IO.Path.Combine(Windir, "regsvr32.exe")).WaitForExit()
+        Dim Path As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Windir & IO.Path.PathSeparator & Path)
+        Try
+            Assert.NotEqual("TRUE", SetupWinsockOCX())
+        Finally
+            Environment.SetEnvironmentVariable("PATH", Path)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub VersionMenuOpensHistory()
         My.Forms.Form1.Show()
         My.Forms.Form1.版本信息ToolStripMenuItem.PerformClick()
