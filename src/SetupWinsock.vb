@@ -18,7 +18,7 @@ Partial Public Class SetupWinsock
     End Sub
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
         Timer1.Enabled = False
-        Dim ocx As String = [Environ]("Windir") & "\system32\mswinsck.ocx"
+        Dim ocx As String = Environ("Windir") & "\system32\mswinsck.ocx"
         If Dir(ocx, FileAttribute.Normal) = "" Then
             Dim Msg As String
             Msg = SetupWinsockOCX()

@@ -16,9 +16,9 @@ Module 公共函数
     ''' Returns "TRUE" if present or installed; otherwise the exception message.
     ''' </summary>
     Public Function SetupWinsockOCX() As String
-        Dim dir1 As String = Environ("Windir") & "\system32\mswinsck.ocx"
+        Dim ocx As String = Environ("Windir") & "\system32\mswinsck.ocx"
 
-        If Dir(dir1) <> "" Then
+        If Dir(ocx) <> "" Then
             Return "TRUE"
         End If
 
@@ -26,14 +26,14 @@ Module 公共函数
 
             Dim bt As Byte() = My.Resources.MSWINSCK
 
-            Dim fs As New IO.FileStream(dir1, IO.FileMode.OpenOrCreate)
+            Dim fs As New IO.FileStream(ocx, IO.FileMode.OpenOrCreate)
 
             fs.Write(bt, 0, bt.Length)
 
             fs.Close()
 
             ' Waits for registration, so a failed one is returned as the error.
-            Dim regsvr32 As Process = Process.Start("regsvr32.exe", "/s """ & dir1 & """")
+            Dim regsvr32 As Process = Process.Start("regsvr32.exe", "/s """ & ocx & """")
             regsvr32.WaitForExit()
             If regsvr32.ExitCode <> 0 Then Return "regsvr32.exe 注册失败，返回值 " & regsvr32.ExitCode
 
