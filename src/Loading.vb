@@ -23,9 +23,9 @@ Public Class Loading
     Private Sub Loading_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ReleaseCapture()
-            ' SC_MOVE + 2 gives &HF012, which starts a mouse-driven move so the borderless form
-            ' can be dragged from any point.
-            SendMessage(Me.Handle.ToInt32, WM_SYSCOMMAND, SC_MOVE + 2, 0)
+            ' SC_MOVE + HTCAPTION gives &HF012, which starts a mouse-driven move so the borderless
+            ' form can be dragged from any point.
+            SendMessage(Me.Handle.ToInt32, WM_SYSCOMMAND, SC_MOVE + HTCAPTION, 0)
         End If
     End Sub
 
