@@ -38,7 +38,7 @@ Public Class Loading
         Timer1.Enabled = False
         CheckForIllegalCrossThreadCalls = False
         ' Connects on a separate thread so the loop below keeps pumping messages while it waits.
-        Dim Start As New System.Threading.Thread(AddressOf Star)
+        Dim Start As New System.Threading.Thread(AddressOf Connect)
         Start.Start()
         PictureBox5.Image = My.Resources.连接服务器
         ' Polls until state 7. State 8 or 9 ends the program, and any other value keeps waiting.
@@ -90,7 +90,7 @@ Public Class Loading
         End If
     End Sub
 
-    Sub Star()
+    Sub Connect()
         Winsock.LinkService(SIP, "1600", "")
     End Sub
 
